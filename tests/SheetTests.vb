@@ -62,13 +62,13 @@ Public Class SheetTests
         Dim picture = Ctl(opened, "Bild1")
         Dim start = picture.Location
 
-        Cursor.Position = New Point(700, 300)
+        Cursor.Position = New Point(300, 200)
         Raise(picture, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Cursor.Position = New Point(730, 320)
+        Cursor.Position = New Point(330, 220)
         Raise(picture, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
         Assert.Equal(New Point(start.X + 30, start.Y + 20), picture.Location)
 
-        Cursor.Position = New Point(760, 340)
+        Cursor.Position = New Point(360, 240)
         Raise(picture, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 70, 50, 0))
         Assert.Equal(New Point(start.X + 30, start.Y + 20), picture.Location)
 
