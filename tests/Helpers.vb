@@ -18,19 +18,14 @@ Module Helpers
     End Function
 
     Function Ctl(form As Form, name As String) As Control
-        Return CType(form.GetType().GetProperty(name, Members).GetValue(form), Control)
+        Return CType(Member(form, name), Control)
     End Function
 
+    ''' <summary>A field or property of <paramref name="owner"/>, public or not.</summary>
     Function Member(owner As Object, name As String) As Object
-        Dim t = owner.GetType()
-        Do Until t Is Nothing
-            Dim field = t.GetField(name, Members Or BindingFlags.DeclaredOnly)
-            If field IsNot Nothing Then Return field.GetValue(owner)
-            Dim prop = t.GetProperty(name, Members Or BindingFlags.DeclaredOnly)
-            If prop IsNot Nothing Then Return prop.GetValue(owner)
-            t = t.BaseType
-        Loop
-        Throw New MissingMemberException(owner.GetType().Name, name)
+        Dim field = owner.GetType().GetField(name, Members)
+        If field IsNot Nothing Then Return field.GetValue(owner)
+        Return owner.GetType().GetProperty(name, Members).GetValue(owner)
     End Function
 
     ''' <summary>Calls a protected On... method, as the control does for a user's input.</summary>
