@@ -11,12 +11,17 @@ ByVal hWnd As System.IntPtr,
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
         p = System.Diagnostics.Process.Start("calc.exe")
-        ' Wait until the calculator accepts input, so MainWindowHandle is set before SetWindowPos
-        ' uses it.
-        p.WaitForInputIdle()
-        ' -1 is HWND_TOPMOST; with SWP_NOSIZE and SWP_NOMOVE the zero position and size are
-        ' ignored, so only the Z order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        ' Where calc.exe only starts the calculator app and exits at once (current Windows), its
+        ' process has no window to wait for or to put on top, and both calls below throw.
+        Try
+            ' Wait until the calculator accepts input, so MainWindowHandle is set before SetWindowPos
+            ' uses it.
+            p.WaitForInputIdle()
+            ' -1 is HWND_TOPMOST; with SWP_NOSIZE and SWP_NOMOVE the zero position and size are
+            ' ignored, so only the Z order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     Dim a As Integer, x As Integer, y As Integer, newpoint As New System.Drawing.Point
 

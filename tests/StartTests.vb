@@ -33,4 +33,21 @@ Public Class StartTests
             Process.GetProcessById(calculator.Id).Kill()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' J3 where calc.exe is a launcher that exits at once (tests/Launcher first on PATH): the click
+    ''' throws nothing. Its exit races the click's wait, so the button is clicked many times.
+    ''' </summary>
+    <Fact>
+    Public Sub CalculatorButtonBearsALauncherThatExitsAtOnce()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Launcher") & IO.Path.PathSeparator & path)
+        Try
+            For i = 1 To 1000
+                Click(Forms.Ungleich0.Rechner)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
 End Class
