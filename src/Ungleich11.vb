@@ -185,7 +185,8 @@ Public Class Ungleich11
 	Private Sub Eintrag5_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag5.KeyPress
 		If e.KeyChar = vbCr Then ' Überprüfung ob eine Texteingabe oder Bestätigung des Textes
 			' Exact string match as well; MaxLength 5 on Eintrag5 leaves no room for separators.
-			If Eintrag5.Text = "64400" Then ' Einlesen des Textes
+			' Worked: 84 G₁ and 116 G₂ use 200 housings and 748 h, giving 23520 + 40600 = 64120 €.
+			If Eintrag5.Text = "64120" Then ' Einlesen des Textes
 				MsgBox("Richtig")
 				Eintrag5.ReadOnly = True
 				Loesung5.Visible = True
@@ -194,7 +195,7 @@ Public Class Ungleich11
 				MsgBox("Bitte eíne Eingabe machen!")
 			Else
 				MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-				Eintrag5.Text = "64400"
+				Eintrag5.Text = "64120"
 				Eintrag5.ReadOnly = True
 				a = 1
 				Loesung5.Visible = True

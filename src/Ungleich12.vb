@@ -165,7 +165,9 @@ Public Class Ungleich12
     Private Sub Eintrag7_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag7.KeyPress
 
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
-            If Eintrag7.Text = "350" Then
+            ' For c), 16 A and 1 B earn 144 + 7 = 151 € in 160 + 20 = 180 minutes with 48 + 2 = 50 €
+            ' of material. A earns more per minute, and a 17th A would pass the 50 €.
+            If Eintrag7.Text = "180" Then
                 MsgBox("Richtig")
                 Eintrag7.ReadOnly = True
                 Loesung7.Visible = True
@@ -174,7 +176,7 @@ Public Class Ungleich12
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag7.Text = "350"
+                Eintrag7.Text = "180"
                 Eintrag7.ReadOnly = True
                 Loesung7.Visible = True
                 Loesung7.Focus()

@@ -19,9 +19,9 @@ Public Class Ungleich6
 
         Aufgabe2.Enabled = False
 
-        ' This replaces the whole task text. The spaces before "< x < -2" leave the gap that
+        ' This replaces the whole task text. The spaces before "< x < 1" leave the gap that
         ' Eintrag2 covers, so changing them shifts the text against the box.
-        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf & vbLf & "(x + 2)² < 9             < x < -2"
+        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf & vbLf & "(x + 2)² < 9             < x < 1"
 
         Bild1.Visible = True
         Bild1.Image = My.Resources.Ungleich_36

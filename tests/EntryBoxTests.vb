@@ -36,12 +36,12 @@ Public Class EntryBoxTests
         {"Ungleich9", "Aufgabe11", "Eintrag10", "8", "Loesung11", False},
         {"Ungleich11", "Aufgabe1", "Eintrag1", "375", "Loesung1", False},
         {"Ungleich11", "Aufgabe3", "Eintrag3", "2", "Loesung3", False},
-        {"Ungleich11", "Aufgabe5", "Eintrag5", "64400", "Loesung5", False},
+        {"Ungleich11", "Aufgabe5", "Eintrag5", "64120", "Loesung5", False},
         {"Ungleich11", "Aufgabe7", "Eintrag7", "2", "Loesung7", False},
         {"Ungleich12", "Aufgabe1", "Eintrag1", "30", "Loesung1", False},
         {"Ungleich12", "Aufgabe3", "Eintrag3", "300", "Loesung3", False},
         {"Ungleich12", "Aufgabe5", "Eintrag5", "6", "Loesung5", False},
-        {"Ungleich12", "Aufgabe7", "Eintrag7", "350", "Loesung7", False},
+        {"Ungleich12", "Aufgabe7", "Eintrag7", "180", "Loesung7", False},
         {"Ungleich13", "Aufgabe1", "Eintrag1", "4,6", "Loesung1", False},
         {"Ungleich13", "Aufgabe3", "Eintrag3", "45", "Loesung3", False}}
 

@@ -16,6 +16,12 @@ Public Class SheetTests
         Assert.True(sheet1.Loesung1.Visible)
         sheet1.Close()
 
+        Dim sheet6 = Forms.Ungleich6
+        sheet6.Show()
+        Click(sheet6.Aufgabe2)
+        Assert.EndsWith("(x + 2)² < 9             < x < 1", sheet6.Text2.Text)
+        sheet6.Close()
+
         Dim sheet9 = Forms.Ungleich9
         sheet9.Show()
         Click(sheet9.Aufgabe9)
