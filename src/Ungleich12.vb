@@ -16,7 +16,7 @@ Public Class Ungleich12
         Aufgabe1.Enabled = False
         ' The run of spaces at the end of the question leaves a gap that the input box Eintrag1
         ' covers.
-        Text1.Text = "Eine Fabrik stellt zwei unterschiedliche " & vbLf & "Bauteile in 2 getrennten Werken her. Für " & vbLf & "Bauteil A sind in Werk 1 5 Arbeitstakte und " & vbLf & "anschließend in Werk 2 noch 2 Arbeitstakte " & vbLf & "nötig. Bauteil B benötigt 3 Arbeitstakte in " & vbLf & "Werk 1 wie in Werk 2. Werk 1 hat eine " & vbLf & "maximale Kapazität von 240 Arbeitstakten " & vbLf & "Werk 2 eine von 180. Jedes Bauteil A liefert " & vbLf & "einen Gewinn von 240 €, B einen von 160 €. " & vbLf & "Bei welchen Stückzahlen ist der Gewinn G " & vbLf & "am größten? Bei 30 A und        B."
+        Text1.Text = "Eine Fabrik stellt zwei unterschiedliche " & vbLf & "Bauteile in 2 getrennten Werken her. Für " & vbLf & "Bauteil A sind in Werk 1 5 Arbeitstakte und " & vbLf & "anschließend in Werk 2 noch 3 Arbeitstakte " & vbLf & "nötig. Bauteil B benötigt 3 Arbeitstakte in " & vbLf & "Werk 1 wie in Werk 2. Werk 1 hat eine " & vbLf & "maximale Kapazität von 240 Arbeitstakten " & vbLf & "Werk 2 eine von 180. Jedes Bauteil A liefert " & vbLf & "einen Gewinn von 240 €, B einen von 160 €. " & vbLf & "Bei welchen Stückzahlen ist der Gewinn G " & vbLf & "am größten? Bei 30 A und        B."
         a = 0
         Eintrag1.Visible = True
         Eintrag1.Focus()
@@ -94,8 +94,8 @@ Public Class Ungleich12
         ' The answer is checked only on Enter, by exact string comparison. Leading spaces or zeros
         ' count as wrong, and MaxLength 3 from the designer caps the input.
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
-            ' With 30 parts A, 5·30 + 3B ≤ 240 gives B ≤ 30, and 2·30 + 3B ≤ 180 gives B ≤ 40, so
-            ' B = 30.
+            ' With 30 parts A, 5·30 + 3B ≤ 240 gives B ≤ 30, and 3·30 + 3B ≤ 180 gives B ≤ 30, so
+            ' B = 30, where both works are full.
             If Eintrag1.Text = "30" Then
                 MsgBox("Richtig")
                 Eintrag1.ReadOnly = True

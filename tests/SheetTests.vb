@@ -22,6 +22,12 @@ Public Class SheetTests
         Assert.EndsWith("(x + 2)² < 9             < x < 1", sheet6.Text2.Text)
         sheet6.Close()
 
+        Dim sheet12 = Forms.Ungleich12
+        sheet12.Show()
+        Click(sheet12.Aufgabe1)
+        Assert.Contains("in Werk 2 noch 3 Arbeitstakte", sheet12.Text1.Text)
+        sheet12.Close()
+
         Dim sheet9 = Forms.Ungleich9
         sheet9.Show()
         Click(sheet9.Aufgabe9)
