@@ -12,7 +12,8 @@ ByVal hWnd As System.IntPtr,
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
         p = System.Diagnostics.Process.Start("calc.exe")
         ' Where calc.exe only starts the calculator app and exits at once (current Windows), its
-        ' process has no window to wait for or to put on top, and both calls below throw.
+        ' process has no window to wait for or to put on top, and waiting on it or asking for its
+        ' window throws.
         Try
             ' Wait until the calculator accepts input, so MainWindowHandle is set before SetWindowPos
             ' uses it.
