@@ -17,9 +17,8 @@ Public Class Ungleich7
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         Aufgabe1.Enabled = False
         a = 0
-        ' The Integer 1 converts to True here (0 to False elsewhere). Tasks without an input box
-        ' go straight to their solution button.
-        Loesung1.Visible = 1
+        ' Tasks without an input box go straight to their solution button.
+        Loesung1.Visible = True
         Loesung1.Focus()
     End Sub
 
@@ -33,16 +32,16 @@ Public Class Ungleich7
                                 vbLf & "2x² + 18x + 21 > x² + 5x - 9     " & vbLf &
                                 vbLf & "x >         v x < -10"
         ' Bild1 is shown only for this task; the other handlers only hide it.
-        Bild1.Image = (My.Resources.Ungleich_48)
-        Bild1.Visible = 1
-        Eintrag2.Visible = 1
+        Bild1.Image = My.Resources.Ungleich_48
+        Bild1.Visible = True
+        Eintrag2.Visible = True
         Eintrag2.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
-        Loesung3.Visible = 1
+        Loesung3.Visible = True
         Loesung3.Focus()
         a = 0
     End Sub
@@ -53,14 +52,14 @@ Public Class Ungleich7
         ' Eintrag4 supplies the 6.
         Text4.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf &
                                 vbLf & "(6 - x)(x² + 0,3x) ≤ 0     " & "-0,3 ≤ x ≤ 0 v x ≥"
-        Eintrag4.Visible = 1
+        Eintrag4.Visible = True
         Eintrag4.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
         Aufgabe5.Enabled = False
-        Loesung5.Visible = 1
+        Loesung5.Visible = True
         Loesung5.Focus()
         a = 0
     End Sub
@@ -70,14 +69,14 @@ Public Class Ungleich7
         ' -9x³ - 9x = -9x(x² + 1), and x² + 1 > 0, so the inequality reduces to x > 0.
         Text6.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf &
                                 vbLf & "-9x³ - 9x < 0         " & "x > "
-        Eintrag6.Visible = 1
+        Eintrag6.Visible = True
         Eintrag6.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Aufgabe7.Enabled = False
-        Loesung7.Visible = 1
+        Loesung7.Visible = True
         Loesung7.Focus()
         a = 0
     End Sub
@@ -88,14 +87,14 @@ Public Class Ungleich7
         ' for x + 11 < 0, i.e. x < -11. MaxLength 3 on Eintrag8 fits "-11".
         Text8.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf &
                                 vbLf & "-4,2x²(x + 11)(x - 3)² > 0      " & "x <"
-        Eintrag8.Visible = 1
+        Eintrag8.Visible = True
         Eintrag8.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe9_Click(sender As Object, e As EventArgs) Handles Aufgabe9.Click
         Aufgabe9.Enabled = False
-        Loesung9.Visible = 1
+        Loesung9.Visible = True
         Loesung9.Focus()
         a = 0
     End Sub
@@ -106,14 +105,14 @@ Public Class Ungleich7
         ' 2, i.e. -√2 < x < √2. Eintrag10 supplies the digit under the last root.
         Text10.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf &
                                 vbLf & " 18x² + 12" & vbLf & "------------- < 0        - √2 < x < √" & vbLf & "  (x² - 2)³"
-        Eintrag10.Visible = 1
+        Eintrag10.Visible = True
         Eintrag10.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe11_Click(sender As Object, e As EventArgs) Handles Aufgabe11.Click
         Aufgabe11.Enabled = False
-        Loesung11.Visible = 1
+        Loesung11.Visible = True
         Loesung11.Focus()
         a = 0
     End Sub
@@ -124,14 +123,14 @@ Public Class Ungleich7
         ' so Eintrag12 expects "-2".
         Text12.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x ∈ ℝ:" & vbLf &
                                 vbLf & "(x + 2)(x - 4)(x + 5) ≥ 0              " & "- 5 ≤ x ≤          v x ≥ 4"
-        Eintrag12.Visible = 1
+        Eintrag12.Visible = True
         Eintrag12.Focus()
         a = 0
     End Sub
 
     Private Sub Aufgabe13_Click(sender As Object, e As EventArgs) Handles Aufgabe13.Click
         Aufgabe13.Enabled = False
-        Loesung13.Visible = 1
+        Loesung13.Visible = True
         Loesung13.Focus()
         a = 0
     End Sub
@@ -156,9 +155,9 @@ Public Class Ungleich7
             If Eintrag2.Text = "-3" Then
                 MsgBox("Richtig")
                 Eintrag2.ReadOnly = True
-                Loesung2.Visible = 1
+                Loesung2.Visible = True
                 Loesung2.Focus()
-            ElseIf Eintrag2.Text = ("") Then
+            ElseIf Eintrag2.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
@@ -167,13 +166,13 @@ Public Class Ungleich7
                 Eintrag2.Text = "-3"
                 Eintrag2.ReadOnly = True
                 a = 1
-                Loesung2.Visible = 1
+                Loesung2.Visible = True
                 Loesung2.Focus()
             End If
             ' Bild1 is hidden once an answer was accepted or filled in; after an empty entry it
             ' stays visible.
             If Eintrag2.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
     End Sub
@@ -183,20 +182,20 @@ Public Class Ungleich7
             If Eintrag4.Text = "6" Then
                 MsgBox("Richtig")
                 Eintrag4.ReadOnly = True
-                Loesung4.Visible = 1
+                Loesung4.Visible = True
                 Loesung4.Focus()
-            ElseIf Eintrag4.Text = ("") Then
+            ElseIf Eintrag4.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "6"
                 Eintrag4.ReadOnly = True
                 a = 1
-                Loesung4.Visible = 1
+                Loesung4.Visible = True
                 Loesung4.Focus()
             End If
             If Eintrag4.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
     End Sub
@@ -206,20 +205,20 @@ Public Class Ungleich7
             If Eintrag6.Text = "0" Then
                 MsgBox("Richtig")
                 Eintrag6.ReadOnly = True
-                Loesung6.Visible = 1
+                Loesung6.Visible = True
                 Loesung6.Focus()
-            ElseIf Eintrag6.Text = ("") Then
+            ElseIf Eintrag6.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag6.Text = "0"
                 Eintrag6.ReadOnly = True
-                Loesung6.Visible = 1
+                Loesung6.Visible = True
                 Loesung6.Focus()
                 a = 1
             End If
             If Eintrag6.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
     End Sub
@@ -229,20 +228,20 @@ Public Class Ungleich7
             If Eintrag8.Text = "-11" Then
                 MsgBox("Richtig")
                 Eintrag8.ReadOnly = True
-                Loesung8.Visible = 1
+                Loesung8.Visible = True
                 Loesung8.Focus()
-            ElseIf Eintrag8.Text = ("") Then
+            ElseIf Eintrag8.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag8.Text = "-11"
                 Eintrag8.ReadOnly = True
-                Loesung8.Visible = 1
+                Loesung8.Visible = True
                 Loesung8.Focus()
                 a = 1
             End If
             If Eintrag8.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
 
@@ -253,20 +252,20 @@ Public Class Ungleich7
             If Eintrag10.Text = "2" Then
                 MsgBox("Richtig")
                 Eintrag10.ReadOnly = True
-                Loesung10.Visible = 1
+                Loesung10.Visible = True
                 Loesung10.Focus()
-            ElseIf Eintrag10.Text = ("") Then
+            ElseIf Eintrag10.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag10.Text = "2"
                 Eintrag10.ReadOnly = True
-                Loesung10.Visible = 1
+                Loesung10.Visible = True
                 Loesung10.Focus()
                 a = 1
             End If
             If Eintrag10.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
 
@@ -277,20 +276,20 @@ Public Class Ungleich7
             If Eintrag12.Text = "-2" Then
                 MsgBox("Richtig")
                 Eintrag12.ReadOnly = True
-                Loesung12.Visible = 1
+                Loesung12.Visible = True
                 Loesung12.Focus()
-            ElseIf Eintrag12.Text = ("") Then
+            ElseIf Eintrag12.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag12.Text = "-2"
                 Eintrag12.ReadOnly = True
-                Loesung12.Visible = 1
+                Loesung12.Visible = True
                 Loesung12.Focus()
                 a = 1
             End If
             If Eintrag12.Text <> "" Then
-                Bild1.Visible = 0
+                Bild1.Visible = False
             End If
         End If
     End Sub
