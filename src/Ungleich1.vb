@@ -13,7 +13,7 @@ Public Class Ungleich1
 
         ' The text is rewritten with "x ≥ " after f), so the prompt stands beside Eintrag2. The
         ' designer text lacks it.
-        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichungen für x ∈ ℚ:" & Chr(10) & "a) 3x + 17 ≤ 29" & Chr(10) & "b) 19 + 4x ≥ 27" & Chr(10) & "c) 6x - 11 > 13" & Chr(10) & "d) 16 - 2x > 12" & Chr(10) & "e) 25 + x < 36" & Chr(10) & "f) 7x - 18 ≥ 2x - 13    " & "x ≥ "
+        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichungen für x ∈ ℚ:" & vbLf & "a) 3x + 17 ≤ 29" & vbLf & "b) 19 + 4x ≥ 27" & vbLf & "c) 6x - 11 > 13" & vbLf & "d) 16 - 2x > 12" & vbLf & "e) 25 + x < 36" & vbLf & "f) 7x - 18 ≥ 2x - 13    " & "x ≥ "
         Eintrag2.Visible = True
         Eintrag2.Focus()
         a = 0
@@ -31,7 +31,7 @@ Public Class Ungleich1
         Aufgabe4.Enabled = False
 
         ' "x ≤ " is placed after c), the part that Eintrag4 checks.
-        Text4.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichungen für x ∈ ℚ:" & Chr(10) & "a) 4 * (x + 7) > 44" & Chr(10) & "b) 15 * (2x - 2) ≤ - 15" & Chr(10) & "c) 3 * (8 - 5x) ≥ 4 - 13x     " & "x ≤ " & Chr(10) & "d) 4 * (3x - 1) ≤ 19x - 4"
+        Text4.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichungen für x ∈ ℚ:" & vbLf & "a) 4 * (x + 7) > 44" & vbLf & "b) 15 * (2x - 2) ≤ - 15" & vbLf & "c) 3 * (8 - 5x) ≥ 4 - 13x     " & "x ≤ " & vbLf & "d) 4 * (3x - 1) ≤ 19x - 4"
         Eintrag4.Visible = True
         Eintrag4.Focus()
         a = 0
@@ -48,7 +48,7 @@ Public Class Ungleich1
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
         Aufgabe6.Enabled = False
         ' "x ≤ " is placed after b), the part that Eintrag6 checks.
-        Text6.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichungen für x ∈ ℚ:" & Chr(10) & "a) (x + 5)² < (x - 3)²" & Chr(10) & "b) (x + 4)² ≤ " & "(x - 3)(x + 3)     " & "x ≤ " & Chr(10) & "c) (x - 4)(5 + x) ≥ (x + 1)²" & Chr(10) & "d) (3x - 4)² < (3x - 2)(3x + 2)"
+        Text6.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichungen für x ∈ ℚ:" & vbLf & "a) (x + 5)² < (x - 3)²" & vbLf & "b) (x + 4)² ≤ " & "(x - 3)(x + 3)     " & "x ≤ " & vbLf & "c) (x - 4)(5 + x) ≥ (x + 1)²" & vbLf & "d) (3x - 4)² < (3x - 2)(3x + 2)"
 
         Eintrag6.Visible = True
         Eintrag6.Focus()

@@ -80,7 +80,7 @@ d) -------- - ---------- > ----- - -------------     x >
 
     Private Sub Eintrag1_Keypress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Eintrag1.KeyPress
         ' Only Enter triggers the check. Every other key is typed into the box as normal.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' Only the exact text "0,25" counts as right, so "0.25" or ",25" is treated as wrong
             ' and overwritten. MaxLength 4 on Eintrag1 leaves room for exactly this answer.
             If Eintrag1.Text = "0,25" Then
@@ -109,7 +109,7 @@ d) -------- - ---------- > ----- - -------------     x >
     End Sub
 
     Private Sub Eintrag3_Keypress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Eintrag3.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' Eintrag3 has MaxLength 1, so only a single character can be checked here.
             If Eintrag3.Text = "2" Then
                 MsgBox("Richtig")

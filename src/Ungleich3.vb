@@ -106,7 +106,7 @@ Public Class Ungleich3
     Private Sub Eintrag2_Keypress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag2.KeyPress
         ' Only Enter starts the check; other keys just type into the box. The test is an exact
         ' string match, so MaxLength must stay wide enough for the expected value.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag2.Text = "3" Then
                 MsgBox("Richtig")
                 Eintrag2.ReadOnly = True
@@ -134,7 +134,7 @@ Public Class Ungleich3
     End Sub
 
     Private Sub Eintrag4_Keypress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag4.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag4.Text = "2" Then
                 MsgBox("Richtig")
                 Eintrag4.ReadOnly = True
@@ -157,7 +157,7 @@ Public Class Ungleich3
     End Sub
 
     Private Sub Eintrag6_Keypress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag6.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             ' Eintrag6 has MaxLength 2 so the minus sign fits; Eintrag8 is set up the same way for
             ' "-3".
             If Eintrag6.Text = "-1" Then
@@ -183,7 +183,7 @@ Public Class Ungleich3
 
 
     Private Sub Eintrag8_Keypress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag8.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag8.Text = "-3" Then
                 MsgBox("Richtig")
                 Eintrag8.ReadOnly = True
@@ -206,7 +206,7 @@ Public Class Ungleich3
     End Sub
 
     Private Sub Eintrag10_Keypress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag10.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag10.Text = "5" Then
                 MsgBox("Richtig")
                 Eintrag10.ReadOnly = True

@@ -58,7 +58,7 @@ Public Class Ungleich4
     End Sub
 
     ''' <summary>
-    ''' Only Enter (ChrW(13)) triggers the check. The match is exact, so Eintrag2.MaxLength must
+    ''' Only Enter triggers the check. The match is exact, so Eintrag2.MaxLength must
     ''' stay at least as long as "1".
     ''' </summary>
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress

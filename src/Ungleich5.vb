@@ -19,7 +19,7 @@ Public Class Ungleich5
         ' The text repeats the designer text and appends the start of the answer. The entry box is
         ' positioned to follow it, so changing the wording or the layout separates the text from
         ' the box.
-        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & Chr(10) & Chr(10) & "|x| + 2x < 1        x < 1/"
+        Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "|x| + 2x < 1        x < 1/"
         Eintrag2.Visible = True
         Eintrag2.Focus()
         a = 0
@@ -32,7 +32,7 @@ Public Class Ungleich5
     End Sub
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
         Aufgabe4.Enabled = False
-        Text4.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & Chr(10) & Chr(10) & " |2x - 1| " & ChrW(8805) & " |x - 1|      x ≥ 2/3 v x ≤ "
+        Text4.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & " |2x - 1| " & ChrW(8805) & " |x - 1|      x ≥ 2/3 v x ≤ "
         Eintrag4.Visible = True
         Eintrag4.Focus()
         a = 0
@@ -45,7 +45,7 @@ Public Class Ungleich5
     End Sub
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
         Aufgabe6.Enabled = False
-        Text6.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & Chr(10) & Chr(10) & "|x + 2| - x " & ChrW(8805) & " 3         x ≤"
+        Text6.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "|x + 2| - x " & ChrW(8805) & " 3         x ≤"
         Eintrag6.Visible = True
         Eintrag6.Focus()
         a = 0
@@ -58,7 +58,7 @@ Public Class Ungleich5
     End Sub
     Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
         Aufgabe8.Enabled = False
-        Text8.Text = "Bestimmen Sie die Lösungsmenge der" & Chr(10) & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & Chr(10) & Chr(10) & " |2x + 1| " & ChrW(8804) & " |3x - 2|      x ≥ 3 v x ≤ "
+        Text8.Text = "Bestimmen Sie die Lösungsmenge der" & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & " |2x + 1| " & ChrW(8804) & " |3x - 2|      x ≥ 3 v x ≤ "
         Eintrag8.Visible = True
         Eintrag8.Focus()
         a = 0
@@ -71,7 +71,7 @@ Public Class Ungleich5
     End Sub
     Private Sub Aufgabe10_Click(sender As Object, e As EventArgs) Handles Aufgabe10.Click
         Aufgabe10.Enabled = False
-        Text10.Text = "Bestimmen Sie die Lösungsmenge der " & Chr(10) & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & Chr(10) & Chr(10) & "      1              1" & Chr(10) & "----------- " & ChrW(8804) & " ----------                " & ChrW(8804) & " x ≤ 10" & Chr(10) & " |2x + 4|      |3x - 6| "
+        Text10.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "      1              1" & vbLf & "----------- " & ChrW(8804) & " ----------                " & ChrW(8804) & " x ≤ 10" & vbLf & " |2x + 4|      |3x - 6| "
         Eintrag10.Visible = True
         Eintrag10.Focus()
         a = 0

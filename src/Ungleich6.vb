@@ -185,8 +185,8 @@ Public Class Ungleich6
 
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress
 
-        ' Chr(13) is Enter, so the check runs only on Enter. Other keys just type into the box.
-        If e.KeyChar = Chr(13) Then
+        ' The check runs only on Enter. Other keys just type into the box.
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' This is an exact string match, so " -5" or "- 5" counts as wrong. MaxLength 2 leaves
             ' room for a sign and one digit. Worked answer: (x + 2)² < 9 gives -3 < x + 2 < 3, so
             ' -5 < x < 1.
@@ -220,7 +220,7 @@ Public Class Ungleich6
 
     Private Sub Eintrag4_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag4.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' (x + 4)² ≥ 1 gives x + 4 ≥ 1 or x + 4 ≤ -1, so x ≥ -3 or x ≤ -5.
             If Eintrag4.Text = "-3" Then
                 MsgBox("Richtig")
@@ -246,7 +246,7 @@ Public Class Ungleich6
 
     Private Sub Eintrag6_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag6.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' (x + 6)² ≤ 9 gives -3 ≤ x + 6 ≤ 3, so -9 ≤ x ≤ -3.
             If Eintrag6.Text = "-3" Then
                 MsgBox("Richtig")
@@ -271,7 +271,7 @@ Public Class Ungleich6
 
     Private Sub Eintrag8_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag8.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
 
             ' 2x² + 6x - 8 = 2(x + 4)(x - 1), so -4 < x < 1.
             If Eintrag8.Text = "-4" Then
@@ -296,7 +296,7 @@ Public Class Ungleich6
     End Sub
 
     Private Sub Eintrag10_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag10.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' Eintrag10 has MaxLength 1, so only a single character fits. x² - 7x + 10 = (x - 2)(x
             ' - 5), so 2 < x < 5.
             If Eintrag10.Text = "5" Then
@@ -321,7 +321,7 @@ Public Class Ungleich6
     End Sub
 
     Private Sub Eintrag12_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag12.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             ' x² + 10x + 21 = (x + 3)(x + 7), so -7 < x < -3.
             If Eintrag12.Text = "-3" Then
                 MsgBox("Richtig")

@@ -146,12 +146,12 @@ Public Class Ungleich7
     End Sub
 
     ''' <summary>
-    ''' Enter (character 13) submits; other keys just type into the box. The check is an exact
+    ''' Enter submits; other keys just type into the box. The check is an exact
     ''' string match, so " -3" or "- 3" counts as wrong. MaxLength 2 in the designer is just enough
     ''' for "-3".
     ''' </summary>
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag2.Text = "-3" Then
                 MsgBox("Richtig")
                 Eintrag2.ReadOnly = True
@@ -178,7 +178,7 @@ Public Class Ungleich7
     End Sub
 
     Private Sub Eintrag4_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag4.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag4.Text = "6" Then
                 MsgBox("Richtig")
                 Eintrag4.ReadOnly = True
@@ -201,7 +201,7 @@ Public Class Ungleich7
     End Sub
 
     Private Sub Eintrag6_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag6.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag6.Text = "0" Then
                 MsgBox("Richtig")
                 Eintrag6.ReadOnly = True
@@ -224,7 +224,7 @@ Public Class Ungleich7
     End Sub
 
     Private Sub Eintrag8_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag8.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag8.Text = "-11" Then
                 MsgBox("Richtig")
                 Eintrag8.ReadOnly = True
@@ -248,7 +248,7 @@ Public Class Ungleich7
     End Sub
 
     Private Sub Eintrag10_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag10.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag10.Text = "2" Then
                 MsgBox("Richtig")
                 Eintrag10.ReadOnly = True
@@ -272,7 +272,7 @@ Public Class Ungleich7
     End Sub
 
     Private Sub Eintrag12_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag12.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If Eintrag12.Text = "-2" Then
                 MsgBox("Richtig")
                 Eintrag12.ReadOnly = True

@@ -24,7 +24,7 @@ Public Class Ungleich8
         ' Disabled so the task cannot be started again while this form is open.
         Aufgabe1.Enabled = False
         ' Appends "x > " as the prompt for the value typed into Eintrag2.
-        Text1.Text = "Bestimmen Sie die Lösungsmengen der " & Chr(10) & "Ungleichungen für x ∈ ℝ:" & Chr(10) & Chr(10) & "(x - 14)(x² + 5) > 0       x > "
+        Text1.Text = "Bestimmen Sie die Lösungsmengen der " & vbLf & "Ungleichungen für x ∈ ℝ:" & vbLf & vbLf & "(x - 14)(x² + 5) > 0       x > "
         a = 0
         Eintrag2.Visible = True
         Eintrag2.Focus()
@@ -45,7 +45,7 @@ Public Class Ungleich8
 
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress
         ' Only Enter checks the answer. Eintrag2 takes at most two characters.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If Eintrag2.Text = "14" Then
                 MsgBox("Richtig")
                 Eintrag2.ReadOnly = True
