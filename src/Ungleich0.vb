@@ -24,7 +24,7 @@ ByVal hWnd As System.IntPtr,
         Catch ex As InvalidOperationException
         End Try
     End Sub
-    Dim a As Integer, x As Integer, y As Integer, newpoint As New System.Drawing.Point
+    Dim fehler As Integer, x As Integer, y As Integer, newpoint As New System.Drawing.Point
 
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click

@@ -2,7 +2,7 @@ Public Class Ungleich1
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         ' Disabling the label lets each task start only once while this form is open.
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         Loesung1.Visible = True
         Loesung1.Focus()
 
@@ -16,7 +16,7 @@ Public Class Ungleich1
         Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichungen für x ∈ ℚ:" & vbLf & "a) 3x + 17 ≤ 29" & vbLf & "b) 19 + 4x ≥ 27" & vbLf & "c) 6x - 11 > 13" & vbLf & "d) 16 - 2x > 12" & vbLf & "e) 25 + x < 36" & vbLf & "f) 7x - 18 ≥ 2x - 13    " & "x ≥ "
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
@@ -24,7 +24,7 @@ Public Class Ungleich1
 
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
@@ -34,7 +34,7 @@ Public Class Ungleich1
         Text4.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichungen für x ∈ ℚ:" & vbLf & "a) 4 * (x + 7) > 44" & vbLf & "b) 15 * (2x - 2) ≤ - 15" & vbLf & "c) 3 * (8 - 5x) ≥ 4 - 13x     " & "x ≤ " & vbLf & "d) 4 * (3x - 1) ≤ 19x - 4"
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
@@ -42,7 +42,7 @@ Public Class Ungleich1
 
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
@@ -52,14 +52,14 @@ Public Class Ungleich1
 
         Eintrag6.Visible = True
         Eintrag6.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Aufgabe7.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
@@ -92,9 +92,9 @@ Public Class Ungleich1
                     MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                     Eintrag2.Text = "1"
                     Eintrag2.ReadOnly = True
-                    ' a becomes 1 only when a wrong answer was replaced. Every task click sets it
+                    ' fehler becomes 1 only when a wrong answer was replaced. Every task click sets it
                     ' back to 0.
-                    a = 1
+                    fehler = 1
                     Loesung2.Visible = True
                     Loesung2.Focus()
                 End If
@@ -129,7 +129,7 @@ Public Class Ungleich1
                     MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                     Eintrag4.Text = "10"
                     Eintrag4.ReadOnly = True
-                    a = 1
+                    fehler = 1
                     Loesung4.Visible = True
                     Loesung4.Focus()
                 End If
@@ -165,7 +165,7 @@ Public Class Ungleich1
                     Eintrag6.ReadOnly = True
                     Loesung6.Visible = True
                     Loesung6.Focus()
-                    a = 1
+                    fehler = 1
 
                 End If
 
@@ -225,7 +225,7 @@ Public Class Ungleich1
         y = MousePosition.Y - Bild1.Location.Y
         Bild1.BringToFront()
     End Sub
-    Dim a As Integer
+    Dim fehler As Integer
     Dim x As Integer
     Dim y As Integer
     Dim newpoint As New Point

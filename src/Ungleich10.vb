@@ -7,7 +7,7 @@ Public Class Ungleich10
     Dim p As Process
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
-    Dim a, x, y As Integer
+    Dim fehler, x, y As Integer
     Dim newpoint As Point = New Point
 
     <DllImport("user32.dll", EntryPoint:="SetWindowPos", SetLastError:=True)>
@@ -16,7 +16,7 @@ Public Class Ungleich10
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         Loesung1.Visible = True
         Loesung1.Focus()
     End Sub
@@ -34,14 +34,14 @@ Public Class Ungleich10
         Ja.Visible = True
         Ja.Focus()
         Nein.Visible = True
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click

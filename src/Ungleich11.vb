@@ -14,11 +14,11 @@ Public Class Ungleich11
 	Public Const SWP_NOSIZE As Integer = 1
 	Public Const SWP_NOMOVE As Integer = 2
 
-	Dim a, x, y As Integer
+	Dim fehler, x, y As Integer
 	Dim newpoint As New Point
 
 	Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
-		' Disabling the label stops a second click from rewriting the text and resetting a.
+		' Disabling the label stops a second click from rewriting the text and resetting fehler.
 		Aufgabe1.Enabled = False
 		' The spaces after "Gmax =" leave the gap that Eintrag1 covers at 316,231. Changing this
 		' text or the font moves the gap away from the box.
@@ -32,7 +32,7 @@ Public Class Ungleich11
 			"Tee, aber maximal doppelt so viel getrunken " & vbLf &
 			"wird. Mit welchem maximalen Gewinn ist zu " & vbLf &
 			"rechnen?     Gmax =          € "
-		a = 0
+		fehler = 0
 		Eintrag1.Visible = True
 		Eintrag1.Focus()
 	End Sub
@@ -44,7 +44,7 @@ Public Class Ungleich11
 		Aufgabe2.Enabled = False
 		Loesung2.Visible = True
 		Loesung2.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
@@ -60,14 +60,14 @@ Public Class Ungleich11
 			"und Kiefern sein?     Kiefern        ha"
 		Eintrag3.Visible = True
 		Eintrag3.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
 		Aufgabe4.Enabled = False
 		Loesung4.Visible = True
 		Loesung4.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
@@ -82,14 +82,14 @@ Public Class Ungleich11
 			"der maximale Gewinn?     Gmax =                €"
 		Eintrag5.Visible = True
 		Eintrag5.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
 		Aufgabe6.Enabled = False
 		Loesung6.Visible = True
 		Loesung6.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
@@ -104,14 +104,14 @@ Public Class Ungleich11
 			"Schweinefleisch"
 		Eintrag7.Visible = True
 		Eintrag7.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
 		Aufgabe8.Enabled = False
 		Loesung8.Visible = True
 		Loesung8.Focus()
-		a = 0
+		fehler = 0
 	End Sub
 
 	Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
@@ -144,8 +144,8 @@ Public Class Ungleich11
 				' holds the right value.
 				Eintrag1.Text = "375"
 				Eintrag1.ReadOnly = True
-				' a becomes 1 only after a wrong entry; opening any problem sets it back to 0.
-				a = 1
+				' fehler becomes 1 only after a wrong entry; opening any problem sets it back to 0.
+				fehler = 1
 				Loesung1.Visible = True
 				Loesung1.Focus()
 			End If
@@ -171,7 +171,7 @@ Public Class Ungleich11
 				MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
 				Eintrag3.Text = "2"
 				Eintrag3.ReadOnly = True
-				a = 1
+				fehler = 1
 				Loesung3.Visible = True
 				Loesung3.Focus()
 			End If
@@ -197,7 +197,7 @@ Public Class Ungleich11
 				MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
 				Eintrag5.Text = "64120"
 				Eintrag5.ReadOnly = True
-				a = 1
+				fehler = 1
 				Loesung5.Visible = True
 				Loesung5.Focus()
 			End If
@@ -225,7 +225,7 @@ Public Class Ungleich11
 				Eintrag7.ReadOnly = True
 				Loesung7.Visible = True
 				Loesung7.Focus()
-				a = 1
+				fehler = 1
 			End If
 			If Eintrag7.Text <> "" Then ' Umgehung des wiederholten MsgBox-Eintrages
 				Bild1.Visible = False

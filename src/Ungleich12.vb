@@ -8,16 +8,16 @@ Public Class Ungleich12
     Public Const SWP_NOSIZE = &H1
     Public Const SWP_NOMOVE = &H2
     ''' <summary>
-    ''' a is set to 0 when a task is opened and to 1 when a wrong entry was replaced.
+    ''' fehler is set to 0 when a task is opened and to 1 when a wrong entry was replaced.
     ''' </summary>
-    Dim a As Integer
+    Dim fehler As Integer
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         ' Disabling the label means each task can be opened only once per form instance.
         Aufgabe1.Enabled = False
         ' The run of spaces at the end of the question leaves a gap that the input box Eintrag1
         ' covers.
         Text1.Text = "Eine Fabrik stellt zwei unterschiedliche " & vbLf & "Bauteile in 2 getrennten Werken her. Für " & vbLf & "Bauteil A sind in Werk 1 5 Arbeitstakte und " & vbLf & "anschließend in Werk 2 noch 3 Arbeitstakte " & vbLf & "nötig. Bauteil B benötigt 3 Arbeitstakte in " & vbLf & "Werk 1 wie in Werk 2. Werk 1 hat eine " & vbLf & "maximale Kapazität von 240 Arbeitstakten " & vbLf & "Werk 2 eine von 180. Jedes Bauteil A liefert " & vbLf & "einen Gewinn von 240 €, B einen von 160 €. " & vbLf & "Bei welchen Stückzahlen ist der Gewinn G " & vbLf & "am größten? Bei 30 A und        B."
-        a = 0
+        fehler = 0
         Eintrag1.Visible = True
         Eintrag1.Focus()
     End Sub
@@ -29,7 +29,7 @@ Public Class Ungleich12
         Aufgabe2.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
@@ -37,14 +37,14 @@ Public Class Ungleich12
         Text3.Text = "Eine Firma kann 400 Dickdrahtrollen und " & vbLf & "300 Dünndrahtrollen pro Tag herstellen. Sie liefert " & vbLf & "täglich 500 Rollen aus. Pro Dickdrahtrolle verdient " & vbLf & "sie 10 €, pro Dünndrahtrolle 15 €. " & vbLf & "Wieviel Rollen Dick- bzw. Dünndraht muss sie pro " & vbLf & "Tag verkaufen, um einen möglichst großen " & vbLf & "Gewinn G zu erzielen?           Rollen Dünndraht."
         Eintrag3.Visible = True
         Eintrag3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
         Aufgabe4.Enabled = False
         Loesung4.Visible = True
         Loesung4.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
@@ -52,14 +52,14 @@ Public Class Ungleich12
         Text5.Text = "Für welche natürlichen Zahlen x und y ist der " & vbLf & "Ausdruck A = 7x + 5y + 3 am größten, wenn " & vbLf & "x + y maximal = 10 und y mindestens um 2 " & vbLf & "größer ist als x?   y =        "
         Eintrag5.Visible = True
         Eintrag5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
         Aufgabe6.Enabled = False
         Loesung6.Visible = True
         Loesung6.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
@@ -67,14 +67,14 @@ Public Class Ungleich12
         Text7.Text = "Ein Unternehmer stellt Zusatzbauteile für Computer " & vbLf & "her. Für Bauteil A braucht er in der Herstellung " & vbLf & "10 Minuten, für Bauteil B 20 Minuten bei einer " & vbLf & "maximalen Arbeitszeit von 6 h. Für die Material-" & vbLf & "kosten, Bauteil A 3 €, Bauteil B 2 €, stehen ihm " & vbLf & "50 €/Tag zur Verfügung. Bietet er Bauteil A für 9 €, " & vbLf & "Bauteil B für 7 € an, kann er insgesamt " & vbLf & "20 Bauteile/Tag verkaufen." & vbLf & "a) Wieviele Bauteile A und B muss er täglich " & vbLf & "herstellen, wenn er möglichst hohe Einnahmen " & vbLf & "haben will?" & vbLf & "b) Wie hoch ist sein maximaler Gewinn G?" & vbLf & "c) Wie viele Bauteile A und B muss er täglich " & vbLf & "herstellen, wenn er bei möglichst kurzer Arbeitszeit " & vbLf & "mindestens 150 € einnehmen will? " & vbLf & "Wie lange ist seine Arbeitszeit?            Minuten"
         Eintrag7.Visible = True
         Eintrag7.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
         Aufgabe8.Enabled = False
         Loesung8.Visible = True
         Loesung8.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     ''' <summary>
@@ -105,11 +105,11 @@ Public Class Ungleich12
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                ' A wrong answer is overwritten with the correct one and locked, and a is set to
+                ' A wrong answer is overwritten with the correct one and locked, and fehler is set to
                 ' 1. The solution button appears either way.
                 Eintrag1.Text = "30"
                 Eintrag1.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung1.Visible = True
                 Loesung1.Focus()
             End If
@@ -131,7 +131,7 @@ Public Class Ungleich12
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag3.Text = "300"
                 Eintrag3.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung3.Visible = True
                 Loesung3.Focus()
             End If
@@ -156,7 +156,7 @@ Public Class Ungleich12
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag5.Text = "6"
                 Eintrag5.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung5.Visible = True
                 Loesung5.Focus()
             End If
@@ -180,7 +180,7 @@ Public Class Ungleich12
                 Eintrag7.ReadOnly = True
                 Loesung7.Visible = True
                 Loesung7.Focus()
-                a = 1
+                fehler = 1
             End If
         End If
     End Sub

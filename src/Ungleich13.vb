@@ -7,7 +7,7 @@ Public Class Ungleich13
     End Function
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
-    Dim a, x, y As Integer
+    Dim fehler, x, y As Integer
     Dim newpoint As New Point
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
@@ -26,7 +26,7 @@ Public Class Ungleich13
             "Woche einnehmen, um zu möglichst geringen " & vbLf &
             "Kosten K seinen Bedarf zu decken?" & vbLf &
             "Es sind          g der Sorte A."
-        a = 0
+        fehler = 0
         Eintrag1.Visible = True
         Eintrag1.Focus()
     End Sub
@@ -35,7 +35,7 @@ Public Class Ungleich13
         Aufgabe2.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
@@ -58,14 +58,14 @@ Public Class Ungleich13
             "erzielen?            Bauteile B"
         Eintrag3.Visible = True
         Eintrag3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
         Aufgabe4.Enabled = False
         Loesung4.Visible = True
         Loesung4.Focus()
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -89,9 +89,9 @@ Public Class Ungleich13
             Else MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag1.Text = "4,6"
                 Eintrag1.ReadOnly = True
-                ' a is reset to 0 when an exercise opens and set to 1 only when a wrong answer was
+                ' fehler is reset to 0 when an exercise opens and set to 1 only when a wrong answer was
                 ' replaced.
-                a = 1
+                fehler = 1
                 Loesung1.Visible = True
                 Loesung1.Focus()
             End If
@@ -110,7 +110,7 @@ Public Class Ungleich13
             Else MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag3.Text = "45"
                 Eintrag3.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung3.Visible = True
                 Loesung3.Focus()
             End If

@@ -4,7 +4,7 @@ Public Class Ungleich2
     Public Const SWP_NOMOVE As Integer = &H2
     Private Declare Auto Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As UInteger) As Boolean
 
-    Dim a As Integer
+    Dim fehler As Integer
     Dim x As Integer
     Dim y As Integer
     Dim newpoint As New Point
@@ -13,7 +13,7 @@ Public Class Ungleich2
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         Text1.Text = "Bestimmen Sie die Lösungsmenge der 
 Ungleichungen für x ∈ ℚ:
 
@@ -39,7 +39,7 @@ c) 7x + --- < 14x - 1,5       x >
         Aufgabe2.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
@@ -64,7 +64,7 @@ d) -------- - ---------- > ----- - -------------     x >
          5           2            3             6"
         Eintrag3.Visible = True
         Eintrag3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
 #End Region
@@ -96,9 +96,9 @@ d) -------- - ---------- > ----- - -------------     x >
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag1.Text = "0,25"
                 Eintrag1.ReadOnly = True
-                ' a is reset to 0 each time a task opens and set to 1 only when a wrong answer was
+                ' fehler is reset to 0 each time a task opens and set to 1 only when a wrong answer was
                 ' replaced.
-                a = 1
+                fehler = 1
                 Loesung1.Visible = True
                 Loesung1.Focus()
             End If
@@ -122,7 +122,7 @@ d) -------- - ---------- > ----- - -------------     x >
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag3.Text = "2"
                 Eintrag3.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung3.Visible = True
                 Loesung3.Focus()
             End If

@@ -10,15 +10,15 @@ Public Class Ungleich3
     Public Const SWP_NOMOVE = &H2
 
     Private p As Process
-    Dim a As Integer
+    Dim fehler As Integer
     Dim x, y As Integer
     Dim newpoint As New Point
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
-        ' Disabling the label stops a second click from rewriting the task text and resetting a.
+        ' Disabling the label stops a second click from rewriting the task text and resetting fehler.
         Aufgabe1.Enabled = False
-        ' Every task click resets a to 0; only a wrong entry sets it to 1.
-        a = 0
+        ' Every task click resets fehler to 0; only a wrong entry sets it to 1.
+        fehler = 0
         Loesung1.Visible = True
         ' Moving focus to the button lets Enter or Space open the solution right away.
         Loesung1.Focus()
@@ -31,13 +31,13 @@ Public Class Ungleich3
         Text2.Text = "Bestimmen Sie die Lösungsmenge der " + vbLf + "Ungleichung für x ∈ℝ:" + vbLf + vbLf + "  x + 3" + vbLf + "--------- ≥ 3    " + " 2 < x ≤            " + vbLf + " 2x - 4"
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
@@ -45,13 +45,13 @@ Public Class Ungleich3
         Text4.Text = "Bestimmen Sie die Lösungsmenge der " + vbLf + "Ungleichung für x ∈ℝ:" + vbLf + vbLf + " 3x - 1" + vbLf + "--------- < 4    " + "x <         oder x > 7         " + vbLf + "  x - 2"
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
         Aufgabe5.Enabled = False
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
@@ -59,14 +59,14 @@ Public Class Ungleich3
         Text6.Text = "Bestimmen Sie die Lösungsmenge der " + vbLf + "Ungleichung für x ∈ℝ:" + vbLf + vbLf + "     x           x " + vbLf + "--------- - ------- < 0           " + "< x < 0 v 1 < x < ∞            " + vbLf + "  x + 1      x - 1 "
         Eintrag6.Visible = True
         Eintrag6.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Aufgabe7.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
@@ -74,14 +74,14 @@ Public Class Ungleich3
         Text8.Text = "Bestimmen Sie die Lösungsmenge der Ungleichung für x ∈ ℝ:" + vbLf + vbLf + "     x² - 25                x - 5 " + vbLf + "---------------- ≤ 1 + --------          " + "≤ x < 3" + vbLf + " x² + 2x - 15            3 - x"
         Eintrag8.Visible = True
         Eintrag8.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe9_Click(sender As Object, e As EventArgs) Handles Aufgabe9.Click
         Aufgabe9.Enabled = False
         Loesung9.Visible = True
         Loesung9.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe10_Click(sender As Object, e As EventArgs) Handles Aufgabe10.Click
@@ -89,7 +89,7 @@ Public Class Ungleich3
         Text10.Text = "Bestimmen Sie die Lösungsmenge der " + vbLf + "Ungleichung für x ∈ ℝ:" + vbLf + vbLf + " 3        x - 4         x³ - 2x²" + vbLf + "---- - ---------- ≥ ------------        " + "- 2 < x ≤" + vbLf + " 4      8 + 4x       (x² - 4)x"
         Eintrag10.Visible = True
         Eintrag10.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
@@ -116,12 +116,12 @@ Public Class Ungleich3
                 ' An empty box stays editable, so the user can try again.
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
-                ' A wrong answer is overwritten with the correct value and locked. Setting a = 1
+                ' A wrong answer is overwritten with the correct value and locked. Setting fehler = 1
                 ' records that the value was supplied rather than typed by the user.
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag2.Text = "3"
                 Eintrag2.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung2.Visible = True
                 Loesung2.Focus()
             End If
@@ -146,7 +146,7 @@ Public Class Ungleich3
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "2"
                 Eintrag4.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung4.Visible = True
                 Loesung4.Focus()
             End If
@@ -173,7 +173,7 @@ Public Class Ungleich3
                 Eintrag6.ReadOnly = True
                 Loesung6.Visible = True
                 Loesung6.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag6.Text <> "" Then
                 Bild1.Visible = False
@@ -197,7 +197,7 @@ Public Class Ungleich3
                 Eintrag8.ReadOnly = True
                 Loesung8.Visible = True
                 Loesung8.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag8.Text <> "" Then
                 Bild1.Visible = False
@@ -220,7 +220,7 @@ Public Class Ungleich3
                 Eintrag10.ReadOnly = True
                 Loesung10.Visible = True
                 Loesung10.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag10.Text <> "" Then
                 Bild1.Visible = False

@@ -9,14 +9,14 @@ Public Class Ungleich4
     Public Const SWP_NOSIZE = &H1
     Public Const SWP_NOMOVE = &H2
 
-    Dim a, x, y As Integer
+    Dim fehler, x, y As Integer
     Dim newpoint As New Point
 
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         ' Disabling the label lets each exercise be opened only once.
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         ' Visible must come before Focus, because a hidden control cannot take focus.
         Loesung1.Visible = True
         Loesung1.Focus()
@@ -31,14 +31,14 @@ Public Class Ungleich4
                  "  x² + 17      x - 2        5   " & vbLf & "----------- ≤ -------- - -------    x ≤ - 2,5 v -1 < x <             " & vbLf & "    x² - 1       x + 1     x - 1"
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
@@ -48,7 +48,7 @@ Public Class Ungleich4
                  "     1             1       " & vbLf & "--------- - --------- ≤ 0     x ≤         ∨- 3 < x < 2 " & vbLf & " 2x - 4     3x + 9          "
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
@@ -74,9 +74,9 @@ Public Class Ungleich4
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag2.Text = "1"
                 Eintrag2.ReadOnly = True
-                ' a is set to 1 only when a wrong entry was replaced. Each exercise click resets
+                ' fehler is set to 1 only when a wrong entry was replaced. Each exercise click resets
                 ' it to 0.
-                a = 1
+                fehler = 1
                 Loesung2.Visible = True
                 Loesung2.Focus()
             End If
@@ -102,7 +102,7 @@ Public Class Ungleich4
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "-13"
                 Eintrag4.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung4.Visible = True
                 Loesung4.Focus()
             End If

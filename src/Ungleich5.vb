@@ -5,12 +5,12 @@ Public Class Ungleich5
     Private Declare Auto Function SetWindowPos Lib "user32.dll" (hWnd As IntPtr,
         hWndInsertAfter As IntPtr, X As Integer, Y As Integer, cx As Integer,
         cy As Integer, uFlags As UInteger) As Boolean
-    Dim a As Integer
+    Dim fehler As Integer
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         ' Disabling the label stops the exercise from being picked again, so this code runs at
         ' most once per form instance.
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         Loesung1.Visible = True
         Loesung1.Focus()
     End Sub
@@ -22,59 +22,59 @@ Public Class Ungleich5
         Text2.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "|x| + 2x < 1        x < 1/"
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
         Aufgabe4.Enabled = False
         Text4.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & " |2x - 1| " & ChrW(8805) & " |x - 1|      x ≥ 2/3 v x ≤ "
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
         Aufgabe5.Enabled = False
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
         Aufgabe6.Enabled = False
         Text6.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "|x + 2| - x " & ChrW(8805) & " 3         x ≤"
         Eintrag6.Visible = True
         Eintrag6.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Aufgabe7.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
         Aufgabe8.Enabled = False
         Text8.Text = "Bestimmen Sie die Lösungsmenge der" & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & " |2x + 1| " & ChrW(8804) & " |3x - 2|      x ≥ 3 v x ≤ "
         Eintrag8.Visible = True
         Eintrag8.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe9_Click(sender As Object, e As EventArgs) Handles Aufgabe9.Click
         Aufgabe9.Enabled = False
         Loesung9.Visible = True
         Loesung9.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe10_Click(sender As Object, e As EventArgs) Handles Aufgabe10.Click
         Aufgabe10.Enabled = False
         Text10.Text = "Bestimmen Sie die Lösungsmenge der " & vbLf & "Ungleichung für x " + ChrW(8712) + " " + ChrW(&H211D) & ":" & vbLf & vbLf & "      1              1" & vbLf & "----------- " & ChrW(8804) & " ----------                " & ChrW(8804) & " x ≤ 10" & vbLf & " |2x + 4|      |3x - 6| "
         Eintrag10.Visible = True
         Eintrag10.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         ' Ungleich0 is shown before this form closes.
@@ -97,9 +97,9 @@ Public Class Ungleich5
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag2.Text = "3"
                 Eintrag2.ReadOnly = True
-                ' a becomes 1 when the correct answer was filled in for the pupil, and every
+                ' fehler becomes 1 when the correct answer was filled in for the pupil, and every
                 ' exercise click resets it to 0.
-                a = 1
+                fehler = 1
                 Loesung2.Visible = True
                 Loesung2.Focus()
             End If
@@ -125,7 +125,7 @@ Public Class Ungleich5
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "0"
                 Eintrag4.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung4.Visible = True
                 Loesung4.Focus()
             End If
@@ -153,7 +153,7 @@ Public Class Ungleich5
                 Eintrag6.ReadOnly = True
                 Loesung6.Visible = True
                 Loesung6.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag6.Text <> "" Then
                 Bild1.Visible = False
@@ -177,7 +177,7 @@ Public Class Ungleich5
                 Eintrag8.ReadOnly = True
                 Loesung8.Visible = True
                 Loesung8.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag8.Text <> "" Then
                 Bild1.Visible = False
@@ -201,7 +201,7 @@ Public Class Ungleich5
                 Eintrag10.ReadOnly = True
                 Loesung10.Visible = True
                 Loesung10.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag10.Text <> "" Then
                 Bild1.Visible = False

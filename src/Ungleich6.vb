@@ -7,7 +7,7 @@ Public Class Ungleich6
         ' A disabled label raises no further clicks, so each exercise can be started only once
         ' while this form is open.
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
 
         ' Odd-numbered exercises have no input box and go straight to the solution button.
         Loesung1.Visible = True
@@ -31,7 +31,7 @@ Public Class Ungleich6
         Eintrag2.Visible = True
         Eintrag2.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -42,7 +42,7 @@ Public Class Ungleich6
         Loesung3.Visible = True
         Loesung3.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -59,7 +59,7 @@ Public Class Ungleich6
         Eintrag4.Visible = True
         Eintrag4.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -70,7 +70,7 @@ Public Class Ungleich6
         Loesung5.Visible = True
         Loesung5.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -86,7 +86,7 @@ Public Class Ungleich6
         Eintrag6.Visible = True
         Eintrag6.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -97,7 +97,7 @@ Public Class Ungleich6
         Loesung7.Visible = True
         Loesung7.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -113,7 +113,7 @@ Public Class Ungleich6
         Eintrag8.Visible = True
         Eintrag8.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -124,7 +124,7 @@ Public Class Ungleich6
         Loesung9.Visible = True
         Loesung9.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -140,7 +140,7 @@ Public Class Ungleich6
         Eintrag10.Visible = True
         Eintrag10.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -151,7 +151,7 @@ Public Class Ungleich6
         Loesung11.Visible = True
         Loesung11.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -167,7 +167,7 @@ Public Class Ungleich6
         Eintrag12.Visible = True
         Eintrag12.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -203,9 +203,9 @@ Public Class Ungleich6
                 ' is checked only once.
                 Eintrag2.Text = "-5"
                 Eintrag2.ReadOnly = True
-                ' a is reset to 0 whenever an exercise starts and is set to 1 only when a wrong
+                ' fehler is reset to 0 whenever an exercise starts and is set to 1 only when a wrong
                 ' answer was replaced.
-                a = 1
+                fehler = 1
                 Loesung2.Visible = True
                 Loesung2.Focus()
             End If
@@ -233,7 +233,7 @@ Public Class Ungleich6
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "-3"
                 Eintrag4.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung4.Visible = True
                 Loesung4.Focus()
             End If
@@ -261,7 +261,7 @@ Public Class Ungleich6
                 Eintrag6.ReadOnly = True
                 Loesung6.Visible = True
                 Loesung6.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag6.Text <> "" Then
                 Bild1.Visible = False
@@ -287,7 +287,7 @@ Public Class Ungleich6
                 Eintrag8.ReadOnly = True
                 Loesung8.Visible = True
                 Loesung8.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag8.Text <> "" Then
                 Bild1.Visible = False
@@ -312,7 +312,7 @@ Public Class Ungleich6
                 Eintrag10.ReadOnly = True
                 Loesung10.Visible = True
                 Loesung10.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag10.Text <> "" Then
                 Bild1.Visible = False
@@ -336,7 +336,7 @@ Public Class Ungleich6
                 Eintrag12.ReadOnly = True
                 Loesung12.Visible = True
                 Loesung12.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag12.Text <> "" Then
                 Bild1.Visible = False
@@ -430,7 +430,7 @@ Public Class Ungleich6
 
     Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As UInteger) As Boolean
 
-    Dim a As Integer
+    Dim fehler As Integer
     Dim x As Integer
     Dim y As Integer
     Dim newpoint As New Point

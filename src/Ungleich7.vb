@@ -10,13 +10,13 @@ Public Class Ungleich7
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
     ''' <summary>
-    ''' a is set to 0 whenever a task is opened, and to 1 when an entered answer was wrong and
+    ''' fehler is set to 0 whenever a task is opened, and to 1 when an entered answer was wrong and
     ''' replaced.
     ''' </summary>
-    Dim a As Integer
+    Dim fehler As Integer
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
         Aufgabe1.Enabled = False
-        a = 0
+        fehler = 0
         ' Tasks without an input box go straight to their solution button.
         Loesung1.Visible = True
         Loesung1.Focus()
@@ -36,14 +36,14 @@ Public Class Ungleich7
         Bild1.Visible = True
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click
         Aufgabe3.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe4_Click(sender As Object, e As EventArgs) Handles Aufgabe4.Click
@@ -54,14 +54,14 @@ Public Class Ungleich7
                                 vbLf & "(6 - x)(x² + 0,3x) ≤ 0     " & "-0,3 ≤ x ≤ 0 v x ≥"
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe5_Click(sender As Object, e As EventArgs) Handles Aufgabe5.Click
         Aufgabe5.Enabled = False
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
@@ -71,14 +71,14 @@ Public Class Ungleich7
                                 vbLf & "-9x³ - 9x < 0         " & "x > "
         Eintrag6.Visible = True
         Eintrag6.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe7_Click(sender As Object, e As EventArgs) Handles Aufgabe7.Click
         Aufgabe7.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe8_Click(sender As Object, e As EventArgs) Handles Aufgabe8.Click
@@ -89,14 +89,14 @@ Public Class Ungleich7
                                 vbLf & "-4,2x²(x + 11)(x - 3)² > 0      " & "x <"
         Eintrag8.Visible = True
         Eintrag8.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe9_Click(sender As Object, e As EventArgs) Handles Aufgabe9.Click
         Aufgabe9.Enabled = False
         Loesung9.Visible = True
         Loesung9.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe10_Click(sender As Object, e As EventArgs) Handles Aufgabe10.Click
@@ -107,14 +107,14 @@ Public Class Ungleich7
                                 vbLf & " 18x² + 12" & vbLf & "------------- < 0        - √2 < x < √" & vbLf & "  (x² - 2)³"
         Eintrag10.Visible = True
         Eintrag10.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe11_Click(sender As Object, e As EventArgs) Handles Aufgabe11.Click
         Aufgabe11.Enabled = False
         Loesung11.Visible = True
         Loesung11.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe12_Click(sender As Object, e As EventArgs) Handles Aufgabe12.Click
@@ -125,14 +125,14 @@ Public Class Ungleich7
                                 vbLf & "(x + 2)(x - 4)(x + 5) ≥ 0              " & "- 5 ≤ x ≤          v x ≥ 4"
         Eintrag12.Visible = True
         Eintrag12.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe13_Click(sender As Object, e As EventArgs) Handles Aufgabe13.Click
         Aufgabe13.Enabled = False
         Loesung13.Visible = True
         Loesung13.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ' Shows the next sheet before closing this one; Label4 does the same toward Ungleich0.
@@ -162,10 +162,10 @@ Public Class Ungleich7
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 ' A wrong answer is replaced by the expected value and the box is locked. This
-                ' leaves the same state as a correct answer, apart from a = 1.
+                ' leaves the same state as a correct answer, apart from fehler = 1.
                 Eintrag2.Text = "-3"
                 Eintrag2.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung2.Visible = True
                 Loesung2.Focus()
             End If
@@ -190,7 +190,7 @@ Public Class Ungleich7
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "6"
                 Eintrag4.ReadOnly = True
-                a = 1
+                fehler = 1
                 Loesung4.Visible = True
                 Loesung4.Focus()
             End If
@@ -215,7 +215,7 @@ Public Class Ungleich7
                 Eintrag6.ReadOnly = True
                 Loesung6.Visible = True
                 Loesung6.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag6.Text <> "" Then
                 Bild1.Visible = False
@@ -238,7 +238,7 @@ Public Class Ungleich7
                 Eintrag8.ReadOnly = True
                 Loesung8.Visible = True
                 Loesung8.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag8.Text <> "" Then
                 Bild1.Visible = False
@@ -262,7 +262,7 @@ Public Class Ungleich7
                 Eintrag10.ReadOnly = True
                 Loesung10.Visible = True
                 Loesung10.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag10.Text <> "" Then
                 Bild1.Visible = False
@@ -286,7 +286,7 @@ Public Class Ungleich7
                 Eintrag12.ReadOnly = True
                 Loesung12.Visible = True
                 Loesung12.Focus()
-                a = 1
+                fehler = 1
             End If
             If Eintrag12.Text <> "" Then
                 Bild1.Visible = False

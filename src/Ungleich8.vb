@@ -16,7 +16,7 @@ Public Class Ungleich8
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
     Dim p As Process
-    Dim a As Integer
+    Dim fehler As Integer
     Dim x, y As Integer
     Dim newpoint As New Point
 
@@ -25,7 +25,7 @@ Public Class Ungleich8
         Aufgabe1.Enabled = False
         ' Appends "x > " as the prompt for the value typed into Eintrag2.
         Text1.Text = "Bestimmen Sie die Lösungsmengen der " & vbLf & "Ungleichungen für x ∈ ℝ:" & vbLf & vbLf & "(x - 14)(x² + 5) > 0       x > "
-        a = 0
+        fehler = 0
         Eintrag2.Visible = True
         Eintrag2.Focus()
     End Sub
@@ -34,7 +34,7 @@ Public Class Ungleich8
         Aufgabe2.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         ' Shows the overview before closing, so a window stays visible.
@@ -57,8 +57,8 @@ Public Class Ungleich8
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag2.Text = "14"
                 Eintrag2.ReadOnly = True
-                ' a becomes 1 only after a wrong answer. Clicking either task resets it to 0.
-                a = 1
+                ' fehler becomes 1 only after a wrong answer. Clicking either task resets it to 0.
+                fehler = 1
                 Loesung1.Visible = True
                 Loesung1.Focus()
             End If
